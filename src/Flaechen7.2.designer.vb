@@ -1,0 +1,51 @@
+Partial Class Flaechen7
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bild1 As PictureBox
+    Friend WithEvents Loesung9b As Button
+    Friend WithEvents Loesung9a As Button
+    Friend WithEvents Aufgabe9b As Label
+    Friend WithEvents Aufgabe9a As Label
+    Friend WithEvents Loesung8b As Button
+    Friend WithEvents Loesung8a As Button
+    Friend WithEvents Aufgabe8b As Label
+    Friend WithEvents Aufgabe8a As Label
+    Friend WithEvents Loesung7b As Button
+    Friend WithEvents Loesung7a As Button
+    Friend WithEvents Aufgabe7b As Label
+    Friend WithEvents Aufgabe7a As Label
+    Friend WithEvents Loesung6b As Button
+    Friend WithEvents Loesung6a As Button
+    Friend WithEvents Aufgabe6b As Label
+    Friend WithEvents Aufgabe6a As Label
+    Friend WithEvents Loesung5b As Button
+    Friend WithEvents Loesung5a As Button
+    Friend WithEvents Aufgabe5b As Label
+    Friend WithEvents Aufgabe5a As Label
+    Friend WithEvents Loesung4b As Button
+    Friend WithEvents Loesung4a As Button
+    Friend WithEvents Aufgabe4b As Label
+    Friend WithEvents Aufgabe4a As Label
+    Friend WithEvents Loesung3b As Button
+    Friend WithEvents Loesung3a As Button
+    Friend WithEvents Aufgabe3b As Label
+    Friend WithEvents Aufgabe3a As Label
+    Friend WithEvents Loesung2b As Button
+    Friend WithEvents Loesung2a As Button
+    Friend WithEvents Aufgabe2b As Label
+    Friend WithEvents Aufgabe2a As Label
+    Friend WithEvents Loesung1b As Button
+    Friend WithEvents Loesung1a As Button
+    Friend WithEvents Aufgabe1b As Label
+    Friend WithEvents Aufgabe1a As Label
+    Friend WithEvents Loesung9 As Button
+    Friend WithEvents Loesung8 As Button
+    Friend WithEvents Eintrag33 As RichTextBox
+    Friend WithEvents Eintrag31 As RichTextBox
+    Friend WithEvents Loesung7 As Button
+    Friend WithEvents Aufgabe7 As Label
+    Friend WithEvents Eintrag29 As RichTextBox
+    Friend WithEvents Eintrag27 As RichTextBox
+    Friend WithEvents Eintrag25 As RichTextBox
+    Friend WithEvents Eintrag23 As RichTextBox
+End Class
