@@ -227,7 +227,7 @@ Partial Public Class Flaechen7
         Me.Close()
     End Sub
 
-    Private Sub Rechner_Click(sender As Object, e As EventArgs)
+    Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
 
         p = Process.Start("calc.exe")
         ' This waits until the started process is idle with its message loop running, so that

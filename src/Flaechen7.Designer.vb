@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Flaechen7
     Inherits System.Windows.Forms.Form
 
@@ -54,6 +55,7 @@ Partial Class Flaechen7
         Me.Eintrag25 = New System.Windows.Forms.RichTextBox()
         Me.Eintrag23 = New System.Windows.Forms.RichTextBox()
         Me.Label4 = New System.Windows.Forms.Label()
+        Me.Rechner = New System.Windows.Forms.Label()
         Me.Eintrag19 = New System.Windows.Forms.RichTextBox()
         Me.Eintrag17 = New System.Windows.Forms.RichTextBox()
         Me.Eintrag15 = New System.Windows.Forms.RichTextBox()
@@ -809,6 +811,18 @@ Partial Class Flaechen7
         Me.Label4.TabIndex = 2447
         Me.Label4.Text = "zurück"
         '
+        'Rechner
+        '
+        Me.Rechner.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Rechner.AutoSize = True
+        Me.Rechner.BackColor = System.Drawing.Color.White
+        Me.Rechner.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rechner.Location = New System.Drawing.Point(990, 730)
+        Me.Rechner.Name = "Rechner"
+        Me.Rechner.Size = New System.Drawing.Size(64, 16)
+        Me.Rechner.TabIndex = 2523
+        Me.Rechner.Text = "Rechner"
+        '
         'Eintrag19
         '
         Me.Eintrag19.Anchor = System.Windows.Forms.AnchorStyles.None
@@ -1549,6 +1563,7 @@ Partial Class Flaechen7
         Me.Controls.Add(Me.Eintrag25)
         Me.Controls.Add(Me.Eintrag23)
         Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Rechner)
         Me.Controls.Add(Me.Eintrag19)
         Me.Controls.Add(Me.Eintrag17)
         Me.Controls.Add(Me.Eintrag15)

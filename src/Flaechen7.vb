@@ -7,6 +7,7 @@ Partial Public Class Flaechen7
     ''' Eintrag4 and task 3b uses Eintrag11.
     ''' </summary>
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Rechner As System.Windows.Forms.Label
     Friend WithEvents Eintrag19 As System.Windows.Forms.RichTextBox
     Friend WithEvents Eintrag17 As System.Windows.Forms.RichTextBox
     Friend WithEvents Eintrag15 As System.Windows.Forms.RichTextBox

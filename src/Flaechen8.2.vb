@@ -1,12 +1,15 @@
 Partial Public Class Flaechen8
     Inherits System.Windows.Forms.Form
 
+    Dim x, y As Integer
+    Dim newpoint As Point
+
     ''' <summary>
     ''' Every task button works the same way. It resets a to 0 and disables itself so the task is
     ''' shown only once. It then shows the picture, if the task has one, and focuses the answer
     ''' field.
     ''' </summary>
-    Private Sub Aufgabe6a_Click(sender As Object, e As EventArgs)
+    Private Sub Aufgabe6a_Click(sender As Object, e As EventArgs) Handles Aufgabe6a.Click
         a = 0
         Aufgabe6a.Enabled = False
         Bild1.Visible = True
@@ -23,7 +26,7 @@ Partial Public Class Flaechen8
     ''' <summary>
     ''' This task has no answer field. It goes straight to the worked-solution link.
     ''' </summary>
-    Private Sub Aufgabe6b_Click(sender As Object, e As EventArgs)
+    Private Sub Aufgabe6b_Click(sender As Object, e As EventArgs) Handles Aufgabe6b.Click
         a = 0
         Aufgabe6b.Enabled = False
         Bild1.Visible = True
@@ -35,7 +38,7 @@ Partial Public Class Flaechen8
 
     End Sub
 
-    Private Sub Aufgabe7_Click(sender As Object, e As EventArgs)
+    Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
         Text7.Text = "Ein rechteckiges Grundstück ist 861 m² groß und hat eine  " & vbLf &
                           "Straßenfront von 21 m. Das Nachbargrundstück hat eine " & vbLf &
                      "Fläche von 720 m² und eine Straßenfront von 18 m. Um wie " & vbLf &
@@ -144,7 +147,7 @@ Partial Public Class Flaechen8
         Me.Close()
     End Sub
 
-    Private Sub Label4_Click(sender As Object, e As EventArgs)
+    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         Flaechen0.Visible = True
         Me.Close()
     End Sub
@@ -153,7 +156,7 @@ Partial Public Class Flaechen8
     ''' Starts the calculator and keeps it above all other windows, so it stays visible beside this
     ''' form.
     ''' </summary>
-    Private Sub Rechner_Click(sender As Object, e As EventArgs)
+    Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
         p = Process.Start("calc.exe")
         ' The main window handle is zero until the new process has built its window, so
         ' SetWindowPos must wait for that.
@@ -341,7 +344,7 @@ Partial Public Class Flaechen8
 
     End Sub
 
-    Private Sub Eintrag16_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Eintrag16_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag16.KeyPress
         If e.KeyChar = Chr(13) Then
             If Eintrag16.Text = "1561,7" Then
                 MsgBox("Richtig")
@@ -365,7 +368,7 @@ Partial Public Class Flaechen8
 
     End Sub
 
-    Private Sub Eintrag18_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Eintrag18_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag18.KeyPress
         If e.KeyChar = Chr(13) Then
             If Eintrag18.Text = "2105,6" Then
                 MsgBox("Richtig")
@@ -392,7 +395,7 @@ Partial Public Class Flaechen8
     ''' <summary>
     ''' 861 / 21 = 41 m depth and 720 / 18 = 40 m depth, so the difference is 1 m.
     ''' </summary>
-    Private Sub Eintrag20_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Eintrag20_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag20.KeyPress
         If e.KeyChar = Chr(13) Then
             If Eintrag20.Text = "1" Then
                 MsgBox("Richtig")
@@ -410,7 +413,7 @@ Partial Public Class Flaechen8
         End If
     End Sub
 
-    Private Sub Eintrag22_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Eintrag22_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag22.KeyPress
         If e.KeyChar = Chr(13) Then
             If Eintrag22.Text = "518" Then
                 MsgBox("Richtig")
@@ -468,7 +471,7 @@ Partial Public Class Flaechen8
     ''' Sector area: 150/360 × π × 5² ≈ 32.72, so 32,7 m². The 294 plants in the text are 32.7 × 9
     ''' rounded.
     ''' </summary>
-    Private Sub Eintrag28_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Eintrag28_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag28.KeyPress
         If e.KeyChar = Chr(13) Then
             ' Same pattern as Eintrag26: a = 1 decides whether a correct answer also reveals
             ' Loesung8b.
@@ -503,81 +506,81 @@ Partial Public Class Flaechen8
     Private Sub Loesung1_Click(sender As Object, e As EventArgs) Handles Loesung1.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe50.pdf")
     End Sub
-    Private Sub Loesung1a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung1a_Click(sender As Object, e As EventArgs) Handles Loesung1a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe50a.pdf")
     End Sub
-    Private Sub Loesung1b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung1b_Click(sender As Object, e As EventArgs) Handles Loesung1b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe50b.pdf")
     End Sub
     Private Sub Loesung2_Click(sender As Object, e As EventArgs) Handles Loesung2.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe51.pdf")
     End Sub
-    Private Sub Loesung2a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung2a_Click(sender As Object, e As EventArgs) Handles Loesung2a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe51a.pdf")
     End Sub
-    Private Sub Loesung2b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung2b_Click(sender As Object, e As EventArgs) Handles Loesung2b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe51b.pdf")
     End Sub
-    Private Sub Loesung3_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung3_Click(sender As Object, e As EventArgs) Handles Loesung3.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe52.pdf")
     End Sub
-    Private Sub Loesung3a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung3a_Click(sender As Object, e As EventArgs) Handles Loesung3a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe52a.pdf")
     End Sub
-    Private Sub Loesung3b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung3b_Click(sender As Object, e As EventArgs) Handles Loesung3b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe52b.pdf")
     End Sub
-    Private Sub Loesung4_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung4_Click(sender As Object, e As EventArgs) Handles Loesung4.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe53.pdf")
     End Sub
-    Private Sub Loesung4a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung4a_Click(sender As Object, e As EventArgs) Handles Loesung4a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe53a.pdf")
     End Sub
-    Private Sub Loesung4b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung4b_Click(sender As Object, e As EventArgs) Handles Loesung4b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe53b.pdf")
     End Sub
-    Private Sub Loesung5_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung5_Click(sender As Object, e As EventArgs) Handles Loesung5.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe54.pdf")
     End Sub
-    Private Sub Loesung5a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung5a_Click(sender As Object, e As EventArgs) Handles Loesung5a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe54a.pdf")
     End Sub
-    Private Sub Loesung5b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung5b_Click(sender As Object, e As EventArgs) Handles Loesung5b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe54b.pdf")
     End Sub
-    Private Sub Loesung5c_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung5c_Click(sender As Object, e As EventArgs) Handles Loesung5c.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe54c.pdf")
     End Sub
-    Private Sub Loesung6_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung6_Click(sender As Object, e As EventArgs) Handles Loesung6.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe55.pdf")
     End Sub
-    Private Sub Loesung6a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung6a_Click(sender As Object, e As EventArgs) Handles Loesung6a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe55a.pdf")
     End Sub
-    Private Sub Loesung6b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung6b_Click(sender As Object, e As EventArgs) Handles Loesung6b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe55b.pdf")
     End Sub
-    Private Sub Loesung7_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung7_Click(sender As Object, e As EventArgs) Handles Loesung7.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe56.pdf")
     End Sub
-    Private Sub Loesung7a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung7a_Click(sender As Object, e As EventArgs) Handles Loesung7a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe56a.pdf")
     End Sub
-    Private Sub Loesung7b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung7b_Click(sender As Object, e As EventArgs) Handles Loesung7b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe56b.pdf")
     End Sub
-    Private Sub Loesung7c_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung7c_Click(sender As Object, e As EventArgs) Handles Loesung7c.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe56c.pdf")
     End Sub
 
 
-    Private Sub Loesung8_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung8_Click(sender As Object, e As EventArgs) Handles Loesung8.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe57.pdf")
     End Sub
-    Private Sub Loesung8a_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung8a_Click(sender As Object, e As EventArgs) Handles Loesung8a.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe57a.pdf")
     End Sub
-    Private Sub Loesung8b_Click(sender As Object, e As EventArgs)
+    Private Sub Loesung8b_Click(sender As Object, e As EventArgs) Handles Loesung8b.Click
         Process.Start("https://www.lernportal.example/Flaechen/Flaechen_Aufgabe57b.pdf")
     End Sub
 
@@ -585,7 +588,7 @@ Partial Public Class Flaechen8
     ''' Right-clicking the picture hides it, so pupils can clear it out of the way of the text
     ''' without answering.
     ''' </summary>
-    Private Sub Bild1_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub Bild1_MouseClick(sender As Object, e As MouseEventArgs) Handles Bild1.MouseClick
         If e.Button = MouseButtons.Right Then
             Bild1.Visible = False
         End If
@@ -595,7 +598,7 @@ Partial Public Class Flaechen8
     ''' coordinates and Location in the parent's, but the gap between the two systems is constant,
     ''' so it cancels out in MouseMove.
     ''' </summary>
-    Private Sub Bild1_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Bild1_MouseDown(sender As Object, e As MouseEventArgs) Handles Bild1.MouseDown
         x = MousePosition.X - Bild1.Location.X
         y = MousePosition.Y - Bild1.Location.Y
 
@@ -605,7 +608,7 @@ Partial Public Class Flaechen8
     ''' Dragging with the left button keeps the same grab point. For example, grabbing at offset
     ''' (30, 20) and moving the cursor to (500, 300) puts the picture at (470, 280).
     ''' </summary>
-    Private Sub Bild1_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Bild1_MouseMove(sender As Object, e As MouseEventArgs) Handles Bild1.MouseMove
         If e.Button = MouseButtons.Left Then
             newpoint = MousePosition
             newpoint.X -= x

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Flaechen8
     Inherits System.Windows.Forms.Form
 
@@ -44,6 +45,7 @@ Partial Class Flaechen8
         Me.Eintrag28 = New System.Windows.Forms.RichTextBox()
         Me.Eintrag22 = New System.Windows.Forms.RichTextBox()
         Me.Label4 = New System.Windows.Forms.Label()
+        Me.Rechner = New System.Windows.Forms.Label()
         Me.Eintrag20 = New System.Windows.Forms.RichTextBox()
         Me.Eintrag18 = New System.Windows.Forms.RichTextBox()
         Me.Eintrag16 = New System.Windows.Forms.RichTextBox()
@@ -643,6 +645,18 @@ Partial Class Flaechen8
         Me.Label4.Size = New System.Drawing.Size(52, 16)
         Me.Label4.TabIndex = 2535
         Me.Label4.Text = "zurück"
+        '
+        'Rechner
+        '
+        Me.Rechner.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Rechner.AutoSize = True
+        Me.Rechner.BackColor = System.Drawing.Color.White
+        Me.Rechner.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rechner.Location = New System.Drawing.Point(990, 730)
+        Me.Rechner.Name = "Rechner"
+        Me.Rechner.Size = New System.Drawing.Size(64, 16)
+        Me.Rechner.TabIndex = 2605
+        Me.Rechner.Text = "Rechner"
         '
         'Eintrag20
         '
@@ -1475,6 +1489,7 @@ Partial Class Flaechen8
         Me.Controls.Add(Me.Eintrag26)
         Me.Controls.Add(Me.Eintrag22)
         Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Rechner)
         Me.Controls.Add(Me.Eintrag20)
         Me.Controls.Add(Me.Eintrag18)
         Me.Controls.Add(Me.Eintrag16)

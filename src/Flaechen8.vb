@@ -53,6 +53,55 @@ Partial Public Class Flaechen8
     Friend WithEvents Aufgabe8b As Label
     Friend WithEvents Aufgabe8a As Label
     Friend WithEvents Eintrag26 As RichTextBox
+    Friend WithEvents Loesung8b As Button
+    Friend WithEvents Loesung8a As Button
+    Friend WithEvents Loesung7c As Button
+    Friend WithEvents Loesung7b As Button
+    Friend WithEvents Loesung7a As Button
+    Friend WithEvents Loesung6b As Button
+    Friend WithEvents Aufgabe6b As Label
+    Friend WithEvents Loesung6a As Button
+    Friend WithEvents Aufgabe6a As Label
+    Friend WithEvents Loesung5c As Button
+    Friend WithEvents Loesung5b As Button
+    Friend WithEvents Aufgabe5c As Label
+    Friend WithEvents Aufgabe5b As Label
+    Friend WithEvents Loesung5a As Button
+    Friend WithEvents Aufgabe5a As Label
+    Friend WithEvents Loesung4b As Button
+    Friend WithEvents Aufgabe4b As Label
+    Friend WithEvents Loesung4a As Button
+    Friend WithEvents Aufgabe4a As Label
+    Friend WithEvents Loesung3b As Button
+    Friend WithEvents Loesung3a As Button
+    Friend WithEvents Aufgabe3b As Label
+    Friend WithEvents Aufgabe3a As Label
+    Friend WithEvents Loesung2b As Button
+    Friend WithEvents Loesung2a As Button
+    Friend WithEvents Aufgabe2b As Label
+    Friend WithEvents Aufgabe2a As Label
+    Friend WithEvents Loesung1b As Button
+    Friend WithEvents Loesung1a As Button
+    Friend WithEvents Aufgabe1b As Label
+    Friend WithEvents Aufgabe1a As Label
+    Friend WithEvents Loesung8 As Button
+    Friend WithEvents Loesung7 As Button
+    Friend WithEvents Aufgabe7 As Label
+    Friend WithEvents Eintrag28 As RichTextBox
+    Friend WithEvents Eintrag22 As RichTextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Rechner As Label
+    Friend WithEvents Eintrag20 As RichTextBox
+    Friend WithEvents Eintrag18 As RichTextBox
+    Friend WithEvents Eintrag16 As RichTextBox
+    Friend WithEvents Loesung6 As Button
+    Friend WithEvents Loesung5 As Button
+    Friend WithEvents Loesung4 As Button
+    Friend WithEvents Loesung3 As Button
+    Friend WithEvents Aufgabe5 As Label
+    Friend WithEvents Aufgabe4 As Label
+    Friend WithEvents Aufgabe3 As Label
+    Friend WithEvents Bild1 As PictureBox
 
     'Aufgabe1
 
@@ -74,7 +123,7 @@ Partial Public Class Flaechen8
         a = 0
     End Sub
 
-    Private Sub Aufgabe1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe1a.Click
         Aufgabe1a.Enabled = False
         Bild1.Visible = True
         Bild1.Image = My.Resources.Aufgabe50b
@@ -87,7 +136,7 @@ Partial Public Class Flaechen8
         a = 0
     End Sub
 
-    Private Sub Aufgabe1b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe1b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe1b.Click
         Aufgabe1b.Enabled = False
         Text1b.Text = "Wie groß ist die Fläche A? "
         Bild1.Visible = True
@@ -111,7 +160,7 @@ Partial Public Class Flaechen8
         a = 0
     End Sub
 
-    Private Sub Aufgabe2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe2a.Click
         Aufgabe2a.Enabled = False
         Text2a.Text = "Wie groß ist die Fläche A? "
         Bild1.Visible = True
@@ -122,7 +171,7 @@ Partial Public Class Flaechen8
         a = 0
     End Sub
 
-    Private Sub Aufgabe2b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe2b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe2b.Click
         Aufgabe2b.Enabled = False
         Text2b.Text = "Wie groß ist die schraffierte Fläche A? A =             mm²"
         Bild1.Visible = True
@@ -135,7 +184,7 @@ Partial Public Class Flaechen8
 
     'Aufgabe3
 
-    Private Sub Aufgabe3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe3.Click
         ' Text3 is a RichTextBox, unlike the other question fields, so assigning Text replaces its
         ' whole content.
         Text3.Text = "Wie groß ist die schraffierte Fläche A? "
@@ -148,7 +197,7 @@ Partial Public Class Flaechen8
         a = 0
     End Sub
 
-    Private Sub Aufgabe3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe3a.Click
         Aufgabe3a.Enabled = False
         Text3a.Text = "Wie groß ist die Fläche A? A =             mm²"
         Bild1.Visible = True
@@ -159,7 +208,7 @@ Partial Public Class Flaechen8
         a = 0
     End Sub
 
-    Private Sub Aufgabe3b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe3b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe3b.Click
         Aufgabe3b.Enabled = False
         Text3b.Text = "Wie groß ist die schraffierte Fläche A? "
         Bild1.Visible = True
@@ -172,7 +221,7 @@ Partial Public Class Flaechen8
 
     'Aufgabe4
 
-    Private Sub Aufgabe4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe4.Click
         ' vbLf puts the question on a line of its own. This answer is asked in ares rather than m²
         ' or mm². 1 a = 100 m², so a field of 2500 m² is 25 a.
         Text4.Text = "Ein landwirtschaftlicher Betrieb bietet Ackerflächen an." & vbLf & "Wie groß ist die Gesamtfläche A? A =                   a."
@@ -185,7 +234,7 @@ Partial Public Class Flaechen8
         Eintrag10.Focus()
     End Sub
 
-    Private Sub Aufgabe4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe4a.Click
         a = 0
         Aufgabe4a.Enabled = False
         Bild1.Visible = True
@@ -196,7 +245,7 @@ Partial Public Class Flaechen8
         Loesung4a.Focus()
     End Sub
 
-    Private Sub Aufgabe4b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe4b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe4b.Click
         a = 0
         Aufgabe4b.Enabled = False
         Bild1.Visible = True
@@ -209,7 +258,7 @@ Partial Public Class Flaechen8
 
     'Aufgabe5
 
-    Private Sub Aufgabe5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe5.Click
         Text5.Text = "Wie groß ist die Fläche A? "
         a = 0
         Aufgabe5.Enabled = False
@@ -220,7 +269,7 @@ Partial Public Class Flaechen8
         Loesung5.Focus()
     End Sub
 
-    Private Sub Aufgabe5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe5a.Click
         a = 0
         Aufgabe5a.Enabled = False
         Bild1.Visible = True
@@ -232,7 +281,7 @@ Partial Public Class Flaechen8
         Eintrag14.Focus()
     End Sub
 
-    Private Sub Aufgabe5b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe5b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe5b.Click
         a = 0
         Aufgabe5b.Enabled = False
         Text5b.Text = "Wie groß ist die Fläche A? "
@@ -243,7 +292,7 @@ Partial Public Class Flaechen8
         Loesung5b.Focus()
     End Sub
 
-    Private Sub Aufgabe5c_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Aufgabe5c_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe5c.Click
         a = 0
         Aufgabe5c.Enabled = False
         Text5c.Text = "Wie groß ist die Fläche A? A =                   mm²."
