@@ -40,6 +40,7 @@ Public MustInherit Class PageTest
         WhileClosingMessages(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13))))
     End Sub
 
+    ' MsgBox is modal, so a timer closes it; msgbox_text is where Mono's message box form keeps its text.
     Private Sub WhileClosingMessages(action As Action)
         Using t As New Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
