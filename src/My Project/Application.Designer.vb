@@ -5,7 +5,6 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThrough()>
         Public Sub New()
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
-            Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
             ' Every page closes itself after showing the next one, so the program runs until the
             ' last form closes, not only the start page.
