@@ -232,10 +232,15 @@ Partial Public Class Flaechen7
         p = Process.Start("calc.exe")
         ' This waits until the started process is idle with its message loop running, so that
         ' MainWindowHandle refers to its window before SetWindowPos uses it.
-        p.WaitForInputIdle()
-        ' -1 is HWND_TOPMOST, and &H3 is SWP_NOSIZE Or SWP_NOMOVE. The zero position and size are
-        ' therefore ignored, and the calculator only stays above other windows.
-        SetWindowPos(p.MainWindowHandle, New System.IntPtr(-1), 0, 0, 0, 0, &H3)
+        Try
+            p.WaitForInputIdle()
+            ' -1 is HWND_TOPMOST, and &H3 is SWP_NOSIZE Or SWP_NOMOVE. The zero position and size are
+            ' therefore ignored, and the calculator only stays above other windows.
+            SetWindowPos(p.MainWindowHandle, New System.IntPtr(-1), 0, 0, 0, 0, &H3)
+        Catch ex As InvalidOperationException
+            ' The calc.exe of newer Windows versions only launches the calculator app and has
+            ' already exited, so it has no window to keep on top.
+        End Try
     End Sub
 
     ''' <summary>

@@ -160,10 +160,15 @@ Partial Public Class Flaechen8
         p = Process.Start("calc.exe")
         ' The main window handle is zero until the new process has built its window, so
         ' SetWindowPos must wait for that.
-        p.WaitForInputIdle()
-        ' -1 is HWND_TOPMOST. Flags 3 are SWP_NOSIZE plus SWP_NOMOVE, so the zero position and
-        ' size are ignored and only the z-order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3UI)
+        Try
+            p.WaitForInputIdle()
+            ' -1 is HWND_TOPMOST. Flags 3 are SWP_NOSIZE plus SWP_NOMOVE, so the zero position and
+            ' size are ignored and only the z-order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3UI)
+        Catch ex As InvalidOperationException
+            ' The calc.exe of newer Windows versions only launches the calculator app and has
+            ' already exited, so it has no window to keep on top.
+        End Try
     End Sub
 
     ''' <summary>
@@ -399,6 +404,7 @@ Partial Public Class Flaechen8
         If e.KeyChar = Chr(13) Then
             If Eintrag20.Text = "1" Then
                 MsgBox("Richtig")
+                Eintrag20.ReadOnly = True
             Else
                 If Eintrag20.Text = "" Then
                     MsgBox("Bitte eíne Eingabe machen!")
