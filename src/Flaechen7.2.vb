@@ -688,5 +688,22 @@ Partial Public Class Flaechen7
         Process.Start("https://www.area-exercises.example/Flaechen/Flaechen_Aufgabe48a.pdf")
     End Sub
 
+    Private Sub Loesung8b_Click(sender As Object, e As EventArgs) Handles Loesung8b.Click
+        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe48b.pdf")
+    End Sub
+
+    Private Sub Loesung9_Click(sender As Object, e As EventArgs) Handles Loesung9.Click
+        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe49.pdf")
+    End Sub
+
+    Private Sub Loesung9a_Click(sender As Object, e As EventArgs) Handles Loesung9a.Click
+        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe49a.pdf")
+    End Sub
+
+
+    Private Sub Loesung9b_Click(sender As Object, e As EventArgs) Handles Loesung9b.Click
+        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe49b.pdf")
+    End Sub
+
 
 End Class

@@ -4,23 +4,6 @@ Partial Public Class Flaechen7
     Dim x, y As Integer
     Dim newpoint As Point
 
-    Private Sub Loesung8b_Click(sender As Object, e As EventArgs) Handles Loesung8b.Click
-        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe48b.pdf")
-    End Sub
-
-    Private Sub Loesung9_Click(sender As Object, e As EventArgs) Handles Loesung9.Click
-        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe49.pdf")
-    End Sub
-
-    Private Sub Loesung9a_Click(sender As Object, e As EventArgs) Handles Loesung9a.Click
-        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe49a.pdf")
-    End Sub
-
-
-    Private Sub Loesung9b_Click(sender As Object, e As EventArgs) Handles Loesung9b.Click
-        System.Diagnostics.Process.Start("https://www.exercises.example/Flaechen/Flaechen_Aufgabe49b.pdf")
-    End Sub
-
     Private Sub Bild1_MouseClick(sender As Object, e As MouseEventArgs) Handles Bild1.MouseClick
         If e.Button = MouseButtons.Right Then
             Bild1.Visible = False
