@@ -244,11 +244,11 @@ Partial Public Class Flaechen7
     End Sub
 
     ''' <summary>
-    ''' The answer is checked only when Enter (ChrW(13)) is pressed. The check is an exact string
-    ''' match, so " 8" or "8,0" counts as wrong and is overwritten with "8".
+    ''' The answer is checked only when Enter is pressed. The check is an exact string match, so
+    ''' " 8" or "8,0" counts as wrong and is overwritten with "8".
     ''' </summary>
     Private Sub Eintrag1_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag1.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag1.Text = "8" Then
@@ -274,7 +274,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag4_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag4.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             ' The expected strings use a comma as the decimal separator. "2.6" or "2,60" are
@@ -301,7 +301,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag6_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag6.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             If Eintrag6.Text = "5,2" Then
 
@@ -329,7 +329,7 @@ Partial Public Class Flaechen7
 
 
     Private Sub Eintrag8_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag8.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag8.Text = "25,6" Then
@@ -353,7 +353,7 @@ Partial Public Class Flaechen7
 
 
     Private Sub Eintrag11_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag11.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag11.Text = "1120,2" Then
@@ -377,7 +377,7 @@ Partial Public Class Flaechen7
 
 
     Private Sub Eintrag15_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag15.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag15.Text = "291,8" Then
@@ -400,7 +400,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag17_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag17.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag17.Text = "0,9" Then
@@ -423,7 +423,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag19_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag19.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag19.Text = "16,4" Then
@@ -449,7 +449,7 @@ Partial Public Class Flaechen7
     Private Sub Eintrag23_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag23.KeyPress
         ' There is no picture-hiding step here because Aufgabe6a_Click already hides Bild1 when
         ' this exercise opens.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag23.Text = "18,3" Then
@@ -470,7 +470,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag25_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag25.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             ' This expected value has no separator at all, so "4.800" or "4 800" will not match.
@@ -495,7 +495,7 @@ Partial Public Class Flaechen7
 
 
     Private Sub Eintrag27_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag27.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag27.Text = "0,6" Then
@@ -518,7 +518,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag29_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag29.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag29.Text = "108" Then
@@ -543,7 +543,7 @@ Partial Public Class Flaechen7
 
 
     Private Sub Eintrag31_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag31.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag31.Text = "97,5" Then
@@ -566,7 +566,7 @@ Partial Public Class Flaechen7
     End Sub
 
     Private Sub Eintrag33_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag33.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
 
             If Eintrag33.Text = "5,28" Then

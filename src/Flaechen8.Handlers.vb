@@ -172,12 +172,11 @@ Partial Public Class Flaechen8
     End Sub
 
     ''' <summary>
-    ''' The answer check for every Eintrag field runs only on Enter (Chr(13)). The text must match
-    ''' the answer string exactly. A decimal comma is required, so "568.3" or added spaces count as
-    ''' wrong.
+    ''' The answer check for every Eintrag field runs only on Enter. The text must match the answer
+    ''' string exactly. A decimal comma is required, so "568.3" or added spaces count as wrong.
     ''' </summary>
     Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag2.Text = "568,3" Then
                 MsgBox("Richtig")
                 Eintrag2.ReadOnly = True
@@ -207,7 +206,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag4_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag4.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag4.Text = "14200" Then
                 MsgBox("Richtig")
                 Eintrag4.ReadOnly = True
@@ -231,7 +230,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag6_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag6.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag6.Text = "8430" Then
                 MsgBox("Richtig")
                 Eintrag6.ReadOnly = True
@@ -254,7 +253,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag8_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag8.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag8.Text = "1516" Then
                 MsgBox("Richtig")
                 Eintrag8.ReadOnly = True
@@ -278,7 +277,7 @@ Partial Public Class Flaechen8
 
 
     Private Sub Eintrag10_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag10.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag10.Text = "283,71" Then
                 MsgBox("Richtig")
                 Eintrag10.ReadOnly = True
@@ -302,7 +301,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag12_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag12.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag12.Text = "645" Then
                 MsgBox("Richtig")
                 Eintrag12.ReadOnly = True
@@ -326,7 +325,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag14_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag14.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag14.Text = "12" Then
                 MsgBox("Richtig")
                 Eintrag14.ReadOnly = True
@@ -350,7 +349,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag16_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag16.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag16.Text = "1561,7" Then
                 MsgBox("Richtig")
                 Eintrag16.ReadOnly = True
@@ -374,7 +373,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag18_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag18.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag18.Text = "2105,6" Then
                 MsgBox("Richtig")
                 Eintrag18.ReadOnly = True
@@ -401,7 +400,7 @@ Partial Public Class Flaechen8
     ''' 861 / 21 = 41 m depth and 720 / 18 = 40 m depth, so the difference is 1 m.
     ''' </summary>
     Private Sub Eintrag20_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag20.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag20.Text = "1" Then
                 MsgBox("Richtig")
                 Eintrag20.ReadOnly = True
@@ -420,7 +419,7 @@ Partial Public Class Flaechen8
     End Sub
 
     Private Sub Eintrag22_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag22.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If Eintrag22.Text = "518" Then
                 MsgBox("Richtig")
                 Eintrag22.ReadOnly = True
@@ -446,7 +445,7 @@ Partial Public Class Flaechen8
     ''' 942 Mio km in 365 days: 365 × 24 = 8760 h, and 942,000,000 / 8760 ≈ 107534 km/h.
     ''' </summary>
     Private Sub Eintrag26_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag26.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Any correct answer locks the field. The solution link is shown only when a is 1, or
             ' when the answer was wrong.
             If Eintrag26.Text = "107534" And a <> 1 Then
@@ -478,7 +477,7 @@ Partial Public Class Flaechen8
     ''' rounded.
     ''' </summary>
     Private Sub Eintrag28_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag28.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Same pattern as Eintrag26: a = 1 decides whether a correct answer also reveals
             ' Loesung8b.
             If Eintrag28.Text = "32,7" And a <> 1 Then
