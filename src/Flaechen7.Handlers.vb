@@ -3,7 +3,7 @@ Partial Public Class Flaechen7
 
     ''' <summary>
     ''' Every AufgabeX_Click handler follows this pattern. It resets a to 0 and disables its own
-    ''' button so the exercise opens only once. It loads its picture into the shared Bild1. Prompts
+    ''' label so the exercise opens only once. It loads its picture into the shared Bild1. Prompts
     ''' that leave no blank to fill in show their Loesung link straight away instead of an Eintrag
     ''' answer box.
     ''' </summary>

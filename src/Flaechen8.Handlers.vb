@@ -5,7 +5,7 @@ Partial Public Class Flaechen8
     Dim newpoint As Point
 
     ''' <summary>
-    ''' Every task button works the same way. It resets a to 0 and disables itself so the task is
+    ''' Every task label works the same way. It resets a to 0 and disables itself so the task is
     ''' shown only once. It then shows the picture, if the task has one, and focuses the answer
     ''' field.
     ''' </summary>
@@ -505,7 +505,7 @@ Partial Public Class Flaechen8
     End Sub
 
     ''' <summary>
-    ''' Each Loesung label opens its PDF through the shell, so the default browser or PDF viewer
+    ''' Each Loesung button opens its PDF through the shell, so the default browser or PDF viewer
     ''' handles the URL.
     ''' </summary>
     Private Sub Loesung1_Click(sender As Object, e As EventArgs) Handles Loesung1.Click
